@@ -481,9 +481,9 @@ skiptikket:
                         Try
                             System.Windows.Forms.Application.DoEvents()
                             ' The time-out is 121 minutes after the time in column 1. That time is
-                            ' either the file's creation time or the CString time, and DateDiff
+                            ' either the file's creation time or the CString time, and CDate
                             ' parses it as a date string.
-                            If DateDiff(DateInterval.Minute, PCAPfiles(1), DateTime.Now) > 121 Then
+                            If DateDiff(DateInterval.Minute, CDate(PCAPfiles(1)), DateTime.Now) > 121 Then
 
                                 Meldung("Time out record detected - no ticket after 2 hours", True, False)
                                 Try
