@@ -309,11 +309,13 @@ Partial Public Class Form1
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
+    'opens/closes the log view, the part of the window from MainLog on
     Private Sub Fensterbreite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fensterbreite.Click
-        If Me.Width > 430 Then
-            Me.Width = 430
+        If Me.Width > MainLog.Left Then
+            Fensterbreite.Tag = Me.Width
+            Me.Width = MainLog.Left - 19
         Else
-            Me.Width = 1135
+            Me.Width = Fensterbreite.Tag
         End If
     End Sub
 

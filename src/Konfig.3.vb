@@ -57,6 +57,7 @@ Public Sub setup_speichern()
 
             .WriteStartElement("Recorder")
             .WriteAttributeString("innoLic", Form1.AESver(innoLic.Text))
+            .WriteAttributeString("Rname", Form1.AESver(Rname.Text))
             ' The player password is stored here under "deLp" and is also written separately by
             ' WriteplayerPW.
             .WriteAttributeString("deLp", Form1.AESver(PlayerPW.Text))

@@ -36,6 +36,9 @@ Partial Public Class Konfig
                                                 Else InTask.Checked = False
                                                 End If
 
+                                            Case "Password"
+                                                Password.Text = Form1.AESent(.Value)
+
                                             Case "PlayerPort"
                                                 PlayerPort.Text = Form1.AESent(.Value)
                                                 ' Val returns 0 for empty or non-numeric text, so a

@@ -98,6 +98,10 @@ Partial Public Class Konfig
         InitializeComponent()
     End Sub
 
+    Private Sub SetupHeader_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SetupHeader.MouseDown
+        mouseOffset = New Point(-e.X - SetupHeader.Left, -e.Y - SetupHeader.Top)
+    End Sub
+
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
