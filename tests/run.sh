@@ -5,4 +5,4 @@ cd "$(dirname "$0")/.."
 dotnet build stubs/pbx/pbx.vbproj
 dotnet build tests/cyraRio.Tests/cyraRio.Tests.vbproj
 MONO_IOMAP=all xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
-  tests/cyraRio.Tests/bin/Debug/net48/cyraRio.Tests.dll
+  tests/cyraRio.Tests/bin/Debug/net48/cyraRio.Tests.dll -noappdomain

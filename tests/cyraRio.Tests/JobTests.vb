@@ -1,4 +1,5 @@
 Public Class JobTests
+    Implements IClassFixture(Of UiQuit)
 
     Private ReadOnly texts() As String = {"Password", "PlayerPort", "DecKey", "innoLic", "Rname", "PlayerPW", "OUTDIR", "NWDisk", "CDRNWDisk",
         "CFpath", "CFCDR", "IPAddr", "CDRIPAddr", "CFuser", "CDRCFuser", "CFpass", "CDRCFpass", "CDRStorepath", "REStorePath", "CDRREStorePath",

@@ -4,6 +4,7 @@
 ' instances Form1 and Konfig belong to that thread.
 Public Module Ui
     Private host As Form
+    Private uiThread As Threading.Thread
     Public Dir As String
     Public TimerArmed As Boolean
 
@@ -22,14 +23,14 @@ Public Module Ui
     Public Sub Run(ByVal a As Action)
         If host Is Nothing Then
             Dim ready As New Threading.ManualResetEvent(False)
-            Dim t As New Threading.Thread(Sub()
+            uiThread = New Threading.Thread(Sub()
                                               host = New Form
                                               Dim h As IntPtr = host.Handle
                                               ready.Set()
                                               Application.Run()
                                           End Sub)
-            t.IsBackground = True
-            t.Start()
+            uiThread.IsBackground = True
+            uiThread.Start()
             ready.WaitOne()
         End If
         Dim err As Exception = Nothing
@@ -41,6 +42,17 @@ Public Module Ui
                         End Try
                     End Sub)
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
+    End Sub
+
+    ' Ends the forms' thread after the last test, so that nothing is left painting at exit.
+    Public Sub Quit()
+        Run(Sub()
+                cyraRio.My.MyProject.Forms.Form1 = Nothing
+                cyraRio.My.MyProject.Forms.Konfig = Nothing
+                host.Dispose()
+                Application.ExitThread()
+            End Sub)
+        uiThread.Join()
     End Sub
 
     ' A new working folder; the setup, when given, saved there by Konfig; then a new Form1 shown,
@@ -105,6 +117,13 @@ Public Module Ui
     End Function
 End Module
 
+Public Class UiQuit
+    Implements IDisposable
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Quit()
+    End Sub
+End Class
+
 ' The PBX and reporting stand-in of stubs/pbx, on a free port of 127.0.0.1.
 Public Class PbxStub
     Implements IDisposable
@@ -123,7 +142,7 @@ Public Class PbxStub
         l.Start()
         Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
         l.Stop()
-        Dim exe As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim exe As String = Path.GetDirectoryName(GetType(PbxStub).Assembly.Location)
         Do Until File.Exists(Path.Combine(exe, "stubs/pbx/bin/Debug/net48/pbx.exe"))
             exe = Path.GetDirectoryName(exe.TrimEnd("/"c))
         Loop
