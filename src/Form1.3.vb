@@ -142,13 +142,14 @@ Partial Public Class Form1
     Public Sub KonDispatch(ByVal file As String, ByVal key As String)
         Try
             Dim name As String = Mid(file, InStrRev(file, "\") + 1)
-            My.Computer.FileSystem.MoveFile(file, StoreRoot + ActPath + name)
-            Dim fi As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(StoreRoot + ActPath + name)
+            Dim dest As String = StoreRoot + ActPath + name
+            My.Computer.FileSystem.MoveFile(file, dest)
+            Dim fi As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(dest)
             SecFN = name
             SecFL = fi.Length
             SecFW = fi.LastWriteTime
             SecFC = fi.CreationTime
-            If Konfig.CDRStorepath.Text <> "" Then DoBackup(StoreRoot + ActPath + name, name)
+            If Konfig.CDRStorepath.Text <> "" Then DoBackup(dest, name)
             For i = 0 To AgentCNT
                 If Agent(i, 4) = key Then Agent(i, 6) = ""
             Next
