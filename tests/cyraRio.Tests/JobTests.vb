@@ -7,13 +7,6 @@ Public Class JobTests
         "RepUser", "RepPW", "RepPath", "TrunkAccess", "emailAccount", "emailServer", "emailPassword", "PBXip", "PBXuser", "PBXpassw", "PBXsoap"}
     Private ReadOnly boxes() As String = {"InTask", "NoSmallFiles", "HTTPS", "TCRec", "CDRHTTPS", "Syslog", "RepHttps", "SwapIO", "SwapInternal", "PBXhttps", "AppRadioTCP"}
 
-    Private Shared Function FreePort() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
-    End Function
-
     Private Shared Function Ctl(ByVal k As cyraRio.Konfig, ByVal name As String) As Object
         Return GetType(cyraRio.Konfig).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(k)
     End Function

@@ -106,6 +106,14 @@ Public Module Ui
         Return False
     End Function
 
+    ' A port of 127.0.0.1 that nothing listens on.
+    Public Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+    End Function
+
     Public Function Capture(ByVal key As String, ByVal size As Integer) As String
         Dim p As String = Path.Combine(Dir, "cap", key & ".pcap")
         File.WriteAllBytes(p, New Byte(size - 1) {})
@@ -138,10 +146,7 @@ Public Class PbxStub
         For Each c As String In calls
             AddCall(c)
         Next
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+        Port = FreePort()
         Dim exe As String = Path.GetDirectoryName(GetType(PbxStub).Assembly.Location)
         Do Until File.Exists(Path.Combine(exe, "stubs/pbx/bin/Debug/net48/pbx.exe"))
             exe = Path.GetDirectoryName(exe.TrimEnd("/"c))
