@@ -90,7 +90,7 @@ Partial Public Class Form1
             If Konfig.NWDisk.Tag <> "" Then
                 PCAPCFPath = Konfig.NWDisk.Tag + Konfig.CFpath.Text
             Else
-                PCAPCFPath = "http://" + Konfig.ResPath.Text
+                PCAPCFPath = "\\" + Konfig.ResPath.Text
             End If
 
             'Test if folder contains any files
@@ -175,6 +175,7 @@ Partial Public Class Form1
                 System.Windows.Forms.Application.DoEvents()
 
                 PCAPfiles(2) = ""
+                NoSmallFiles = False
                 ' This is cleared for every row, so the completeness test at 260 passes only if
                 ' something run for this row sets it again.
                 Cdata(0, 1) = Nothing
@@ -245,7 +246,7 @@ Partial Public Class Form1
                         If My.Computer.FileSystem.FileExists(s) Then
 
                             ' The limit is 1000 bytes. When a file is under it and the option is
-                            ' off, the flag keeps its value from the previous row.
+                            ' off, the flag stays False.
                             If My.Computer.FileSystem.GetFileInfo(s).Length < 1000 Then
 
                                 If Konfig.NoSmallFiles.Checked = True Then
@@ -391,10 +392,10 @@ skiptikket:
                                         Meldung("Error in rename PCAP files", True, True)
                                         Disklamp.BackColor = Color.Red
                                         RecLastMaster.Text = "Error in rename PCAP files"
+                                        Continue For
                                     End Try
 
 
-                                    ' This runs even when the copy or the rename failed.
                                     KonDispatch(StoreRoot + "REC\" + CDRrec, NewCDRRec)
 
 
@@ -440,9 +441,9 @@ skiptikket:
                                 Try
 
                                     Meldung("delete file on CF", False, False)
-                                    ' The source is deleted whether or not the copy above ran or
-                                    ' succeeded. Small files skipped by NoSmallFiles are therefore
-                                    ' removed without being stored.
+                                    ' The source is deleted after the copy above, or without it
+                                    ' when NoSmallFiles skipped it: small files are removed
+                                    ' without being stored.
                                     My.Computer.FileSystem.DeleteFile(s)
 
 
@@ -510,13 +511,13 @@ skiptikket:
                                 Catch ex As Exception
 
                                     Meldung("Error " + Err.Number.ToString + " in filecopy and rename inside time-out routine", True, False)
+                                    Continue For
 
                                 End Try
 
                                 Try
                                     Meldung("Try Delete Timeout file on CF", False, False)
-                                    ' This deletes the source even when NoSmallFiles skipped the
-                                    ' copy.
+                                    ' This runs only after the copy above has succeeded.
                                     My.Computer.FileSystem.DeleteFile(s)
                                 Catch ex As Exception
                                     Meldung("Error in delete PCAP file after timeout on CF", True, True)

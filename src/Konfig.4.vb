@@ -325,6 +325,7 @@ Partial Public Class Konfig
             RestartMode()
 
         Catch ex As Exception
+            If r IsNot Nothing Then r.Close()
             Form1.Meldung("Error in rading Setup", False, False)
             RestartMode()
             Exit Sub
@@ -391,6 +392,7 @@ Partial Public Class Konfig
             ' Sorting by extension in descending order groups files by type, e.g. ".pcap" comes
             ' before ".log".
             Dim Liste = From file In fic Order By file.Extension Descending
+            ListBox1.DataSource = Nothing
             ListBox1.Items.Clear()
             ListBox1.DataSource = New List(Of IO.FileInfo)(Liste)
             ListBox1.DisplayMember = "Date"
@@ -409,6 +411,7 @@ Partial Public Class Konfig
 
             fic = NWDiRec.GetFiles()
             Dim Liste = From file In fic Order By file.Extension Descending
+            ListBox2.DataSource = Nothing
             ListBox2.Items.Clear()
             ListBox2.DataSource = New List(Of IO.FileInfo)(Liste)
             ListBox2.DisplayMember = "Date"

@@ -2,20 +2,20 @@ Partial Public Class Konfig
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' CDRHts is assigned only in this handler, and only when CDRREStorePath is empty. The other
-    ''' CDR handlers reuse whatever value it last held.
+    ''' CDRHts is assigned only in this handler, also while CDRREStorePath is set. The other CDR
+    ''' handlers reuse whatever value it last held.
     ''' </summary>
     Private Sub CDRHTTPS_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDRHTTPS.CheckedChanged
+        If CDRHTTPS.Checked Then
+            CDRHts = "s"
+        Else
+            CDRHts = ""
+        End If
         If CDRREStorePath.Text <> "" Then
             ' A non-empty override replaces scheme, host and slash handling entirely. For example,
             ' "x/" plus CFCDR "cdr" gives "x/cdr" with no slash appended.
             CDRPath.Text = CDRREStorePath.Text + CFCDR.Text
         Else
-            If CDRHTTPS.Checked Then
-                CDRHts = "s"
-            Else
-                CDRHts = ""
-            End If
             CDRPath.Text = "http" + CDRHts + "://" + CDRIPAddr.Text + "/" + CFCDR.Text
             ' Mid with a start of Len(text) reads the last character, and a start of 0 would throw
             ' on an empty string, so AndAlso must test for empty first.
@@ -39,6 +39,7 @@ Partial Public Class Konfig
         If REStorePath.Text <> "" Then
             RESTCRPath.Text = REStorePath.Text + TCRPath.Text
         Else
+            RESTCRPath.Text = "http" + Hts + "://" + IPAddr.Text + "/" + TCRPath.Text
             If RESTCRPath.Text <> "" AndAlso Mid(RESTCRPath.Text, Len(RESTCRPath.Text), 1) <> "/" Then
                 RESTCRPath.Text = RESTCRPath.Text & "/"
             End If
@@ -104,6 +105,7 @@ Partial Public Class Konfig
         If REStorePath.Text <> "" Then
             ResPath.Text = REStorePath.Text + CFpath.Text
         Else
+            ResPath.Text = IPAddr.Text + "" + CFpath.Text
             If ResPath.Text <> "" AndAlso Mid(ResPath.Text, Len(ResPath.Text), 1) <> "/" Then
                 ResPath.Text = ResPath.Text & "/"
             End If

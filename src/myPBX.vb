@@ -95,8 +95,8 @@ Public Class myPBX
                             End If
                             ix += 1
                         Loop While ix <= 100
-                        ' ix above 100 means all 100 rows were scanned without an Exit Do.
-                        If ix > 100 AndAlso ci.active AndAlso ci.info.Length > 0 Then
+                        ' ix above 100 means all 100 rows were scanned without an Exit Do; ln 0, that none was empty.
+                        If ix > 100 AndAlso ln > 0 AndAlso ci.active AndAlso ci.info.Length > 0 Then
                             Form1.CString(ln, 0) = ci.info(0).vals
                             Form1.CString(ln, 1) = Now.ToString
                             Form1.CString(ln, 2) = n.e164

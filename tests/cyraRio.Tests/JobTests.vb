@@ -109,7 +109,12 @@ Public Class JobTests
                 Assert.Equal("O.K.", K.NWtest.Text)
                 K.Button2.PerformClick()
                 Assert.Equal(1, K.ListBox1.Items.Count)
+                K.TCRPath.Text = "t"
                 K.IPAddr.Text = "host"
+                Assert.Equal("host/cap/", K.ResPath.Text)
+                Assert.Equal("http://host/t/", K.RESTCRPath.Text)
+                K.REStorePath.Text = "nas"
+                K.REStorePath.Text = ""
                 Assert.Equal("host/cap/", K.ResPath.Text)
                 K.RepIPadr.Text = "rep:81"
                 K.RepPath.Text = "/r/"
@@ -143,6 +148,26 @@ Public Class JobTests
                         Assert.NotNull(doc.SelectSingleNode("report/summary/" & n))
                     Next
                 End Sub)
+        End Using
+    End Sub
+
+    'J5: no disk, the capture folder on a share \\server\share (here Dir's first folder and the
+    'rest) under the restore path; a capture whose copy fails stays
+    <Fact>
+    Public Sub PassReadsShareAndKeepsCaptureWhoseCopyFails()
+        Using pbx As New PbxStub("11;1;K1;0711555;0;OUT;42", "12;2;K2;0711666;0;IN;7")
+            Start(Sub(k)
+                      pbx.Setup(k)
+                      k.NWDisk.Text = ""
+                      k.REStorePath.Text = Dir.Substring(1).Replace("/", "\")
+                  End Sub)
+            Capture("K1", 2000)
+            Dim k2 As String = Capture("K2", 2000)
+            File.WriteAllText(Path.Combine(Dir, "store", "REC", "K2.pcap"), "")
+            Tick()
+            Assert.Single(Stored("store", "*_201.OUT.0711555_42_K1.pcap"))
+            Assert.True(File.Exists(k2))
+            Assert.Empty(Stored("store", "*K2.xml"))
         End Using
     End Sub
 
@@ -185,16 +210,20 @@ Public Class JobTests
                   k.RepIPadr.Text = "127.0.0.1:" & FreePort()
                   k.RepPath.Text = "/report/"
               End Sub)
-        Dim old As String = Capture("K1", 2000), young As String = Capture("K2", 2000)
-        File.SetLastWriteTime(old, Now.AddMinutes(-130))
+        Dim old As String = Capture("K1", 2000), young As String = Capture("K2", 2000), failed As String = Capture("K3", 2000)
+        File.SetLastWriteTime(old, Now.AddMinutes(-140))
+        File.SetLastWriteTime(failed, Now.AddMinutes(-130))
+        File.WriteAllText(Path.Combine(Dir, "store", "REC", "K3.pcap"), "")
         Run(Sub() F.CFstatus())
         Pass()
         Assert.Single(Stored("store", "*_U.U.U_U_K1.pcap"))
         Assert.False(File.Exists(old))
         Assert.True(File.Exists(young))
+        Assert.True(File.Exists(failed))
         Run(Sub()
                 Assert.Equal(Color.Red, F.CDRlamp.BackColor)
                 Assert.Contains("Reporting not reachable", Log(F.ErrorLog))
+                Assert.DoesNotContain("Error in storing", Log(F.ErrorLog))
             End Sub)
     End Sub
 
@@ -206,10 +235,13 @@ Public Class JobTests
                       pbx.Setup(k)
                       k.NoSmallFiles.Checked = True
                   End Sub)
-            Dim small As String = Capture("K1", 500)
+            Dim small As String = Capture("K1", 500), late As String = Capture("K2", 2000)
+            File.SetLastWriteTime(small, Now.AddMinutes(-140))
+            File.SetLastWriteTime(late, Now.AddMinutes(-130))
             Tick()
             Assert.False(File.Exists(small))
-            Assert.Empty(Stored("store", "*"))
+            Assert.Empty(Stored("store", "*K1*"))
+            Assert.Single(Stored("store", "*_U.U.U_U_K2.pcap"))
             Assert.Empty(Stored("store/REC", "*"))
         End Using
     End Sub
