@@ -26,7 +26,6 @@ Partial Public Class Form1
 
 
 
-    'REGION 3
     'Start Folder monitor and store audio files
     Public Sub PcapCheck()
 
@@ -146,8 +145,8 @@ Partial Public Class Form1
                         End If
                     Next
 
-                    ' Keys with no capture file are added without ".pcap". The checks at 256 and
-                    ' 234 then keep them out of reporting, copying and time-out handling.
+                    ' Keys with no capture file are added without ".pcap". The ".pcap" checks
+                    ' below then keep them out of reporting, copying and time-out handling.
                     If Not CDRfound Then
                         PCAPfiles(0) = CString(index, 0)
 
@@ -176,7 +175,7 @@ Partial Public Class Form1
 
                 PCAPfiles(2) = ""
                 NoSmallFiles = False
-                ' This is cleared for every row, so the completeness test at 260 passes only if
+                ' This is cleared for every row, so the completeness test below passes only if
                 ' something run for this row sets it again.
                 Cdata(0, 1) = Nothing
 
@@ -190,7 +189,7 @@ Partial Public Class Form1
                 End If
 
 
-                ' MyFLC is False until one full pass ends at 517. That first pass reports every
+                ' MyFLC is False until one full pass has ended. That first pass reports every
                 ' capture. Later passes report only captures whose key is in the agent table.
                 If MyFLC Then
 
@@ -262,7 +261,7 @@ Partial Public Class Form1
                             v = My.Computer.FileSystem.GetFileInfo(s).CreationTime.Year.ToString("0000") + "_" + My.Computer.FileSystem.GetFileInfo(s).CreationTime.Month.ToString("00") + "_" + My.Computer.FileSystem.GetFileInfo(s).CreationTime.Day.ToString("00")
                             v = v + "_" + My.Computer.FileSystem.GetFileInfo(s).CreationTime.Hour.ToString("00") + My.Computer.FileSystem.GetFileInfo(s).CreationTime.Minute.ToString("00")
                             ' The original capture name stays at the end, so ".pcap" remains in
-                            ' CDRrec for the InStr calls at 398 and 440.
+                            ' CDRrec for the InStr calls that name the XML file.
                             CDRrec = v + "_" + Cdata(1, 1) + "." + Cdata(5, 1) + "." + Cdata(3, 1) + "_" + Cdata(6, 1) + "_" + PCAPfiles(0)
 
                             'end record end report sending
@@ -326,7 +325,7 @@ Partial Public Class Form1
 
                                     If y = False Then
                                         ' DeltaMinuten gets only the minute of the hour that was
-                                        ' stored at 358, a value from 0 to 59.
+                                        ' stored with the entry, a value from 0 to 59.
                                         If DeltaMinuten(Val(TCA(z, 2))) = True Then
                                             'wenn Delta grösser als zwei min ist, lösche aus TCA
                                             TCA(z, 0) = ""
@@ -409,7 +408,7 @@ skiptikket:
                                         If SP > 0 Then
 
                                             ' SicherheitsXML reads and replaces PCAPfiles(2), so
-                                            ' it must run before that value is written at 406.
+                                            ' it must run before that value is written below.
                                             SicherheitsXML()
 
 
@@ -420,8 +419,8 @@ skiptikket:
                                             PrintLine(77, AESver(PCAPfiles(2)))
                                             FileClose(77)
 
-                                            ' XMLfe is set only after the write succeeds, and 440
-                                            ' moves whatever path it holds.
+                                            ' XMLfe is set only after the write succeeds, and the
+                                            ' move below takes whatever path it holds.
                                             XMLfe = StoreRoot + "REC\" + Mid(CDRrec, 1, SP) + "xml"
 
 

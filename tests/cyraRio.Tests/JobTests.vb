@@ -15,7 +15,6 @@ Public Class JobTests
         Return String.Join(vbLf, list.Items.Cast(Of String)())
     End Function
 
-    'J1
     <Fact>
     Public Sub StartWithoutSetupFileLogsErrorAndArmsTimer()
         Start()
@@ -23,7 +22,6 @@ Public Class JobTests
         Assert.True(TimerArmed)
     End Sub
 
-    'J2
     <Fact>
     Public Sub SetupPasswordGuardsSetupWindow()
         Start(Sub(k) k.Password.Text = "pw")
@@ -40,7 +38,7 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J3, and J1 with a setup: title and mode
+    'also the title and the mode of a read setup
     <Fact>
     Public Sub SavedSetupIsReadBackWithEveryField()
         Start(Sub(k)
@@ -71,7 +69,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J4: the Test button
     <Fact>
     Public Sub TestButtonChecksCaptureFolder()
         Start(Sub(k)
@@ -98,7 +95,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J4: listing and previews
     <Fact>
     Public Sub SetupListsCapturesAndShowsPaths()
         Start(AddressOf Folders)
@@ -122,7 +118,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J5
     <Fact>
     Public Sub PassStoresCaptureOfEndedCall()
         Using pbx As New PbxStub("11;501;K1;0711555;1;OUT;0", "11;501;K1;0711555;0;OUT;42")
@@ -151,7 +146,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    'J5: no disk, the capture folder on a share \\server\share (here Dir's first folder and the
+    'no disk: the capture folder on a share \\server\share (here Dir's first folder and the
     'rest) under the restore path; a capture whose copy fails stays
     <Fact>
     Public Sub PassReadsShareAndKeepsCaptureWhoseCopyFails()
@@ -171,7 +166,6 @@ Public Class JobTests
         End Using
     End Sub
 
-    'J6
     <Fact>
     Public Sub ThreatCallRecordingKeepsOnlyTicketedCalls()
         Using pbx As New PbxStub("11;1;K1;0711555;0;OUT;42", "12;2;K2;0711666;0;IN;7", "13;3;K3;999;0;OUT;5")
@@ -202,7 +196,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    'J7, with the reporting server not reachable
+    'with the reporting server not reachable
     <Fact>
     Public Sub CaptureWithoutReportIsStoredAfterTimeOut()
         Start(Sub(k)
@@ -227,7 +221,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J8
     <Fact>
     Public Sub SmallCaptureIsDeletedNotStored()
         Using pbx As New PbxStub("11;1;K1;0711555;0;OUT;42")
@@ -246,7 +239,6 @@ Public Class JobTests
         End Using
     End Sub
 
-    'J9
     <Fact>
     Public Sub PbxLinkFillsAgentsAndFollowsCalls()
         Using pbx As New PbxStub()
@@ -272,7 +264,6 @@ Public Class JobTests
         End Using
     End Sub
 
-    'J9: no PBX
     <Fact>
     Public Sub PbxLoginFailureTurnsLinkRed()
         Start(Sub(k)
@@ -286,7 +277,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J10
     <Fact>
     Public Sub FirstRecordingIsAnnouncedToExternalApplication()
         Dim app As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
@@ -309,7 +299,6 @@ Public Class JobTests
         app.Stop()
     End Sub
 
-    'J11
     <Fact>
     Public Sub MasterAlarmIsResetAndSwitchedOff()
         Start()
@@ -329,7 +318,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J11
     <Fact>
     Public Sub Last20ShowsLast30LinesOfSyslog()
         Start(Sub(k) k.Syslog.Checked = True)
@@ -348,7 +336,6 @@ Public Class JobTests
             End Sub)
     End Sub
 
-    'J12
     <Fact>
     Public Sub LogViewOpensAndCloses()
         Start()
