@@ -113,7 +113,7 @@ Partial Public Class Form1
 
                 ' PCAPfiles needs at least three elements. The first becomes the item text and the
                 ' other two become the "since" and "user" columns.
-                PCAPfiles(0) = SortedaFiles(lc).Name.ToString
+                PCAPfiles(0) = SortedaFiles(lc).Name
                 PCAPfiles(1) = SortedaFiles(lc).CreationTime.ToString
 
                 PCAPfiles(2) = "" 'user 

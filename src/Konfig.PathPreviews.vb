@@ -31,7 +31,7 @@ Partial Public Class Konfig
         Else
             ' IPAddr and CFpath are joined directly, with no scheme and no separator, unlike the
             ' CDR and TCR addresses.
-            ResPath.Text = IPAddr.Text + "" + CFpath.Text
+            ResPath.Text = IPAddr.Text + CFpath.Text
             If ResPath.Text <> "" AndAlso Mid(ResPath.Text, Len(ResPath.Text), 1) <> "/" Then
                 ResPath.Text = ResPath.Text & "/"
             End If
@@ -76,7 +76,7 @@ Partial Public Class Konfig
         If REStorePath.Text <> "" Then
             ResPath.Text = REStorePath.Text + CFpath.Text
         Else
-            ResPath.Text = IPAddr.Text + "" + CFpath.Text
+            ResPath.Text = IPAddr.Text + CFpath.Text
             If ResPath.Text <> "" AndAlso Mid(ResPath.Text, Len(ResPath.Text), 1) <> "/" Then
                 ResPath.Text = ResPath.Text & "/"
             End If
@@ -105,7 +105,7 @@ Partial Public Class Konfig
         If REStorePath.Text <> "" Then
             ResPath.Text = REStorePath.Text + CFpath.Text
         Else
-            ResPath.Text = IPAddr.Text + "" + CFpath.Text
+            ResPath.Text = IPAddr.Text + CFpath.Text
             If ResPath.Text <> "" AndAlso Mid(ResPath.Text, Len(ResPath.Text), 1) <> "/" Then
                 ResPath.Text = ResPath.Text & "/"
             End If
@@ -155,7 +155,7 @@ Partial Public Class Konfig
 
     Private Sub Konfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the position is copied, so this window opens at the main form's top-left corner.
-        Location = New Point(My.Forms.Form1.Location.X, My.Forms.Form1.Location.Y)
+        Location = My.Forms.Form1.Location
     End Sub
 
     Private Sub ExitNoSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitNoSave.Click

@@ -453,7 +453,7 @@ Partial Public Class Konfig
         ' "host" and "/cap" give "host/cap/".
         If REStorePath.Text <> "" Then
             ResPath.Text = REStorePath.Text & CFpath.Text
-        Else ResPath.Text = IPAddr.Text & "" & CFpath.Text
+        Else ResPath.Text = IPAddr.Text & CFpath.Text
             If ResPath.Text <> "" Then
                 If Mid$(ResPath.Text, Len(ResPath.Text), 1) <> "/" Then
                     ResPath.Text = ResPath.Text & "/"

@@ -23,12 +23,11 @@ Public Sub setup_speichern()
             End If
         End If
         Form1.Meldung("save setup", False, False)
-        Dim uniEncoding As System.Text.UnicodeEncoding = New System.Text.UnicodeEncoding()
-        Dim impliciteWriter As XmlTextWriter
+        Dim writer As XmlTextWriter
         ' The relative name puts the file in the current working directory, and any existing file
         ' there is replaced. UnicodeEncoding writes UTF-16 with a byte order mark.
-        impliciteWriter = New XmlTextWriter("iRecorder_Setup.xml", uniEncoding)
-        With impliciteWriter
+        writer = New XmlTextWriter("iRecorder_Setup.xml", New System.Text.UnicodeEncoding())
+        With writer
             .Formatting = Formatting.Indented
             .Indentation = 4
             .WriteStartDocument()
@@ -183,20 +182,19 @@ Private Sub WriteplayerPW()
     ' the next statement. The password file may then go unwritten, with no log entry and nothing
     ' raised to setup_speichern.
     On Error Resume Next
-    Dim WPF As DirectoryInfo
+    Dim PlayerDir As DirectoryInfo
     ' Storepath is joined to "TMP" with no separator, so it must already end in a backslash.
     ' "D:\Rec\" gives "D:\Rec\TMP", while "D:\Rec" gives "D:\RecTMP". readPlayerPW builds the same
     ' path, and the two must stay in step.
-    WPF = New DirectoryInfo(Storepath.Text & "TMP")
-    If Not WPF.Exists Then
-        WPF.Create()
+    PlayerDir = New DirectoryInfo(Storepath.Text & "TMP")
+    If Not PlayerDir.Exists Then
+        PlayerDir.Create()
     End If
-    Dim uniEncoding As System.Text.UnicodeEncoding = New System.Text.UnicodeEncoding()
-    Dim impliciteWriter As XmlTextWriter
+    Dim writer As XmlTextWriter
     ' This file is overwritten on every save and holds only the player password, under
     ' Player/S/@S2.
-    impliciteWriter = New XmlTextWriter(WPF.FullName & "\SPlayer.xml", uniEncoding)
-    With impliciteWriter
+    writer = New XmlTextWriter(PlayerDir.FullName & "\SPlayer.xml", New System.Text.UnicodeEncoding())
+    With writer
         .Formatting = Formatting.Indented
         .Indentation = 4
         .WriteStartDocument()
@@ -214,12 +212,12 @@ End Sub
 Public Sub readPlayerPW()
     Try
         PlPW = ""
-        Dim RPF As DirectoryInfo = New DirectoryInfo(Storepath.Text & "TMP")
-        If Not RPF.Exists Then
+        Dim PlayerDir As DirectoryInfo = New DirectoryInfo(Storepath.Text & "TMP")
+        If Not PlayerDir.Exists Then
             Exit Sub
         End If
-        Dim impliciteReader As XmlTextReader = New System.Xml.XmlTextReader(RPF.FullName & "\SPlayer.xml")
-        With impliciteReader
+        Dim reader As XmlTextReader = New System.Xml.XmlTextReader(PlayerDir.FullName & "\SPlayer.xml")
+        With reader
             While .Read
                 If .NodeType = Xml.XmlNodeType.Element Then
                     Select Case .Name

@@ -2,8 +2,8 @@ Imports cyraRio.pbx_wsdl
 
 Public Class myPBX
     Inherits pbx
-    Delegate Sub threadentry2(ByRef f As Form1, ByRef e As PollCompletedEventArgs)
-    Dim form As form1
+    Delegate Sub PollResultCallback(ByRef f As Form1, ByRef e As PollCompletedEventArgs)
+    Dim form As Form1
 
     Sub New(ByRef form As Form1)
         Try
@@ -30,7 +30,7 @@ Public Class myPBX
     ''' </summary>
     Private Sub pollCB(ByVal sender As Object, ByVal e As PollCompletedEventArgs) Handles MyBase.PollCompleted
         Try
-            Dim d As New threadentry2(AddressOf callPollResult)
+            Dim d As New PollResultCallback(AddressOf callPollResult)
             Me.form.Invoke(d, form, e)
             form.pollActive -= 1
         Catch ex As Exception
