@@ -17,12 +17,7 @@ Partial Public Class Form1
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally block makes sure the base form is always released, even when disposing the
-        ' component container throws.
         Try
-            ' When disposing is False, the call comes from the finalizer, so managed members such
-            ' as the container are not touched. The container can also be Nothing if no designer
-            ' component needed one.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
@@ -54,27 +49,15 @@ Partial Public Class Form1
     Public Playcnt As Double 'Counter um analog zu Track Länge bei Play Player Runterzulaufen
     Public PlayerStart As Boolean 'Boolean der Anzeigt, ob Player und Slider per Timer herunterlaufen
     Public mouseOffset As Point
-    ''' <summary>
-    ''' At class level, Dim declares Private fields. Both names here are String, because the As
-    ''' clause covers the whole list.
-    ''' </summary>
     Dim ResourceFilePath, FileToPlay As String 'Sollen Player für die richtige Aufnahme Datei auf Festplatte und Webport sorgen
     Dim ResourceURL As String
     Public SchirmMaxX, SchirmMaxY As Integer
     Public sDrive As String
     Public CFpath As String
     Public MapCF, TestF, RenOK, FileToProcess As Boolean
-    ''' <summary>
-    ''' Arrays declared without bounds stay Nothing until ReDim sizes them, so indexing before that
-    ''' raises NullReferenceException. This also applies to Rdata, Cdata, TCA, TCF, Agent, CString
-    ''' and LicUser.
-    ''' </summary>
     Public FileToKill(,) As String
     Public StoreRoot As String
     Public MainlDelay As Integer
-    ''' <summary>
-    ''' All three names are Integer and start at 0.
-    ''' </summary>
     Public DimCDR0, MyActDay, Gag As Integer
     Public PlPP As Integer
     Public CDR0new As Boolean
@@ -85,10 +68,6 @@ Partial Public Class Form1
     Public myRoot As String
     Public Rdata(,) As Object
     Public Cdata(,) As Object
-    ''' <summary>
-    ''' This array stays Nothing until it is assigned. Calling Length on it before then raises
-    ''' NullReferenceException. Creg, SendToPL and SendToAppServer behave the same way.
-    ''' </summary>
     Public PCAPfiles() As String
     Public StartUpFase As Boolean
     Public ReportingOK, Doblinken, DemoMode As Boolean
@@ -107,10 +86,6 @@ Partial Public Class Form1
     Private itm As ListViewItem
     Private pbxTimer As myPBX
     Private pbxbroken As Boolean
-    ''' <summary>
-    ''' Shared means there is one value for every Form1 instance, and it can be read without a form
-    ''' reference. pbxUser is also Shared.
-    ''' </summary>
     Public Shared pbxUrl As String
     Public htps As String
     Public Shared pbxUser As String
@@ -125,10 +100,6 @@ Partial Public Class Form1
     Public Echocheck As Boolean
     Public TCA(,) As String
     Public TCF(,) As String
-    ''' <summary>
-    ''' The untyped System.Array gives no element type at compile time, so element access goes
-    ''' through late binding or casts.
-    ''' </summary>
     Public SOAPgar As System.Array
     Public PCP As Integer
     Public AgentCNT As Integer
@@ -137,22 +108,13 @@ Partial Public Class Form1
     Private streamw As StreamWriter
     Private streamr As StreamReader
     Private client As TcpClient
-    ''' <summary>
-    ''' Thread fields are Nothing until a thread is created and assigned.
-    ''' </summary>
     Private t As Thread
     Private nick As String
     Private StartupTCP As Boolean
     Private mainthread As Thread
     Private server As TcpListener
     Public IPport As Integer
-    ''' <summary>
-    ''' This field is Nothing until a list is created and assigned.
-    ''' </summary>
     Private List As List(Of Connection)
-    ''' <summary>
-    ''' SecFW and SecFC are both DateTime and start at DateTime.MinValue.
-    ''' </summary>
     Public SecFW, SecFC As DateTime
     Public SecFN As String
     Public SecFL As Double
@@ -169,10 +131,6 @@ Partial Public Class Form1
     Public RecKeepAlive, Threadcnt As Integer
     Public KeepAlive As Integer
     Public Instring As String
-    ''' <summary>
-    ''' Code running on these threads must not touch the form's controls directly. Windows Forms
-    ''' requires control access on the creating thread, for example through Invoke or BeginInvoke.
-    ''' </summary>
     Public tx, tx2, tx3, tx4, tx5 As Thread
     Public Creg() As Integer
     Public CString(,) As String

@@ -9,9 +9,6 @@ Partial Public Class Konfig
         ' Only the left button moves the window. Right or middle drags, and moves with no button
         ' pressed, leave the position as it is.
         If (e.Button = Windows.Forms.MouseButtons.Left) Then
-            ' MousePosition is in screen coordinates, the same space as a top-level form's
-            ' Location, so no conversion is needed. Point is a structure, so tmp is a copy and
-            ' offsetting it does not touch the cursor.
             Dim tmp As Point = Windows.Forms.Control.MousePosition
             ' mouseOffset must hold the form's corner relative to the grab point, usually
             ' negative, so the grabbed spot stays under the cursor. For example, with the cursor

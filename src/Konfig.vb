@@ -79,20 +79,11 @@ Partial Public Class Konfig
     Friend WithEvents DecKey As System.Windows.Forms.TextBox
     Friend WithEvents NoSmallFiles As System.Windows.Forms.CheckBox
 
-    ''' <summary>
-    ''' These Public fields can be read and written by any code holding a reference to the form.
-    ''' Until something assigns them, the strings are Nothing and the Point is (0, 0).
-    ''' </summary>
     Public mouseOffset As Point
     Public Hts As String
     Public CDRHts As String
     Public PlPW As String
 
-    ''' <summary>
-    ''' The attribute makes the debugger step over this constructor. Every control field above stays
-    ''' Nothing until InitializeComponent has run, so any code added here that touches a control
-    ''' must come after that call.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
@@ -105,12 +96,7 @@ Partial Public Class Konfig
     'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' MyBase.Dispose sits in Finally so that the base form still releases its controls and
-        ' handle even when disposing the component container throws.
         Try
-            ' The container is disposed only on an explicit Dispose. When disposing is False the
-            ' call comes from the finalizer, and other managed objects must not be touched then.
-            ' The Nothing check covers a form whose container was never assigned.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
